@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button_163 As System.Windows.Forms.Button
+    Friend WithEvents Button_162 As System.Windows.Forms.Button
+    Friend WithEvents Button_161 As System.Windows.Forms.Button
+    Friend WithEvents Button_160 As System.Windows.Forms.Button
+    Friend WithEvents Button_159 As System.Windows.Forms.Button
+    Friend WithEvents Button_158 As System.Windows.Forms.Button
+    Friend WithEvents Button_157 As System.Windows.Forms.Button
+    Friend WithEvents Button_156 As System.Windows.Forms.Button
+    Friend WithEvents Button_155 As System.Windows.Forms.Button
+    Friend WithEvents Button_154 As System.Windows.Forms.Button
+    Friend WithEvents Button_153 As System.Windows.Forms.Button
+    Friend WithEvents Button_152 As System.Windows.Forms.Button
+    Friend WithEvents Button_151 As System.Windows.Forms.Button
+    Friend WithEvents Button_150 As System.Windows.Forms.Button
+    Friend WithEvents Button_149 As System.Windows.Forms.Button
+    Friend WithEvents Button_148 As System.Windows.Forms.Button
+    Friend WithEvents Button_147 As System.Windows.Forms.Button
+    Friend WithEvents Button_146 As System.Windows.Forms.Button
+    Friend WithEvents Button_145 As System.Windows.Forms.Button
+    Friend WithEvents Button_144 As System.Windows.Forms.Button
+    Friend WithEvents Button_143 As System.Windows.Forms.Button
+    Friend WithEvents Button_142 As System.Windows.Forms.Button
+    Friend WithEvents Button_141 As System.Windows.Forms.Button
+    Friend WithEvents Button_140 As System.Windows.Forms.Button
+    Friend WithEvents ListBox_tempo As System.Windows.Forms.ListBox
+    Friend WithEvents ComboBox_mesure As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_son As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_metronimo_gauche As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_metronimo_droite As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel_metronome As System.Windows.Forms.Panel
+    Friend WithEvents Label_temps As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents MétronomeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JeuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ControleurDeVolumeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button_66 As System.Windows.Forms.Button
+    Friend WithEvents Button_166 As System.Windows.Forms.Button
+    Friend WithEvents Button_36 As System.Windows.Forms.Button
+    Friend WithEvents Button_35 As System.Windows.Forms.Button
+    Friend WithEvents Button_34 As System.Windows.Forms.Button
+    Friend WithEvents Button_33 As System.Windows.Forms.Button
+    Friend WithEvents Button_32 As System.Windows.Forms.Button
+    Friend WithEvents Button_31 As System.Windows.Forms.Button
+    Friend WithEvents Button_30 As System.Windows.Forms.Button
+    Friend WithEvents Button_39 As System.Windows.Forms.Button
+    Friend WithEvents Button_38 As System.Windows.Forms.Button
+    Friend WithEvents Button_37 As System.Windows.Forms.Button
+    Friend WithEvents Button_222 As System.Windows.Forms.Button
+    Friend WithEvents Button_221 As System.Windows.Forms.Button
+End Class

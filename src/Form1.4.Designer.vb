@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button_220 As System.Windows.Forms.Button
+    Friend WithEvents Button_219 As System.Windows.Forms.Button
+    Friend WithEvents Button_218 As System.Windows.Forms.Button
+    Friend WithEvents Button_217 As System.Windows.Forms.Button
+    Friend WithEvents Button_216 As System.Windows.Forms.Button
+    Friend WithEvents Button_215 As System.Windows.Forms.Button
+    Friend WithEvents Button_214 As System.Windows.Forms.Button
+    Friend WithEvents Button_213 As System.Windows.Forms.Button
+    Friend WithEvents Button_229 As System.Windows.Forms.Button
+    Friend WithEvents Button_228 As System.Windows.Forms.Button
+    Friend WithEvents Button_227 As System.Windows.Forms.Button
+    Friend WithEvents Button_226 As System.Windows.Forms.Button
+    Friend WithEvents Button_225 As System.Windows.Forms.Button
+    Friend WithEvents Button_224 As System.Windows.Forms.Button
+    Friend WithEvents Button_223 As System.Windows.Forms.Button
+    Friend WithEvents Button_jouer As System.Windows.Forms.Button
+    Friend WithEvents Label_bouton As System.Windows.Forms.Label
+    Friend WithEvents Label_message As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_metronimo2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button_stop_jeu As System.Windows.Forms.Button
+    Friend WithEvents Panel_jeu As System.Windows.Forms.Panel
+    Friend WithEvents Button_aide_jeu As System.Windows.Forms.Button
+    Friend WithEvents Label_niveau As System.Windows.Forms.Label
+    Friend WithEvents Label_temps_jeu As System.Windows.Forms.Label
+    Friend WithEvents Niveau1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer_jeu As System.Windows.Forms.Timer
+    Friend WithEvents Button_suivant As System.Windows.Forms.Button
+    Friend WithEvents Button_precedent As System.Windows.Forms.Button
+    Friend WithEvents Niveau2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Niveau3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Niveau4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Niveau5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AProposToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SiteWebDeQuabeniaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TéléchargerDautresProgrammesQuabeniaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+End Class
