@@ -54,7 +54,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Initialisation_metronome runs before the two combo boxes get their default text.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Initialisation_metronome()
         ComboBox_mesure.Text = "Aucune"
         ComboBox_son.Text = "Classique"
