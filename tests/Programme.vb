@@ -6,6 +6,18 @@ Imports System.Text.RegularExpressions
 ' Tests share one display: they run one after another.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+''' <summary>Each test opens its own Form1 through the program's start, and closes it after.</summary>
+Public MustInherit Class AvecForm1
+    Implements IDisposable
+
+    Protected ReadOnly form As Quabenia.Form1 = Demarrer()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Close()
+    End Sub
+
+End Class
+
 Module Programme
 
     Private Const Membre = BindingFlags.Instance Or BindingFlags.NonPublic
