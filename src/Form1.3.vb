@@ -27,10 +27,9 @@ Partial Public Class Form1
                 Dim x As String
                 ' Label_temps.Text is the only beat counter. It holds the beat about to sound,
                 ' from "1" up to the measure's length, and each branch below compares it with
-                ' exact strings. If it holds a beat past this measure's length, no branch matches.
-                ' For example, "6" is left over after switching from 8 to 3. Then nothing plays,
-                ' and because this handler only writes the label from a matched branch, the
-                ' counter does not move on this tick or any later one.
+                ' exact strings. If it held a beat past this measure's length, no branch would
+                ' match and the counter would not move again; ComboBox_mesure_SelectedIndexChanged
+                ' puts it back to 1 whenever the measure changes, so that it stays in range.
                 x = Label_temps.Text
 
                 ' With no measure, every beat uses the plain click. The counter still toggles
@@ -1095,9 +1094,7 @@ Partial Public Class Form1
         ElseIf son = "Cymbales Hit-hat" Then
             ' The hi-hat, rimshot, ride, snare and bass drum sounds ignore the measure, never
             ' accent and count only 1 and 2. If the label holds 3 or more when one of them is
-            ' chosen, none of their branches matches. This happens, for instance, after a measure
-            ' in 4 stopped on beat 3. Nothing then plays, and the pendulum redraws the same side
-            ' on every tick.
+            ' chosen, for instance on beat 3 of a measure in 4, they play and go back to 1.
             Dim x As String
             x = Label_temps.Text
 
@@ -1106,7 +1103,7 @@ Partial Public Class Form1
                 a = "sons/hithat.wav"
                 sndPlaySound(a, 1)
                 Label_temps.Text = 2
-            ElseIf x = "2" Then
+            Else
                 Dim a As String
                 a = "sons/hithat.wav"
                 sndPlaySound(a, 1)
@@ -1115,8 +1112,8 @@ Partial Public Class Form1
 
             '_____Sonds : Son rimshot
         ElseIf son = "Rimshot" Then
-            ' This sound counts only 1 and 2, like the hi-hat branch, and stalls the same way on a
-            ' leftover beat of 3 or more.
+            ' This sound counts only 1 and 2, like the hi-hat branch, and goes back to 1 the same
+            ' way from a leftover beat of 3 or more.
             Dim x As String
             x = Label_temps.Text
 
@@ -1125,7 +1122,7 @@ Partial Public Class Form1
                 a = "sons/rimshot.wav"
                 sndPlaySound(a, 1)
                 Label_temps.Text = 2
-            ElseIf x = "2" Then
+            Else
                 Dim a As String
                 a = "sons/rimshot.wav"
                 sndPlaySound(a, 1)
@@ -1134,8 +1131,8 @@ Partial Public Class Form1
 
             '_____Sonds : Son cymbales ride
         ElseIf son = "Cymbale Ride" Then
-            ' This sound counts only 1 and 2, like the hi-hat branch, and stalls the same way on a
-            ' leftover beat of 3 or more.
+            ' This sound counts only 1 and 2, like the hi-hat branch, and goes back to 1 the same
+            ' way from a leftover beat of 3 or more.
             Dim x As String
             x = Label_temps.Text
 
@@ -1144,7 +1141,7 @@ Partial Public Class Form1
                 a = "sons/ride.wav"
                 sndPlaySound(a, 1)
                 Label_temps.Text = 2
-            ElseIf x = "2" Then
+            Else
                 Dim a As String
                 a = "sons/ride.wav"
                 sndPlaySound(a, 1)
@@ -1153,8 +1150,8 @@ Partial Public Class Form1
 
             '_____Sonds : Son caisse claire
         ElseIf son = "Caisse claire" Then
-            ' This sound counts only 1 and 2, like the hi-hat branch, and stalls the same way on a
-            ' leftover beat of 3 or more.
+            ' This sound counts only 1 and 2, like the hi-hat branch, and goes back to 1 the same
+            ' way from a leftover beat of 3 or more.
             Dim x As String
             x = Label_temps.Text
 
@@ -1163,7 +1160,7 @@ Partial Public Class Form1
                 a = "sons/caisseclaire.wav"
                 sndPlaySound(a, 1)
                 Label_temps.Text = 2
-            ElseIf x = "2" Then
+            Else
                 Dim a As String
                 a = "sons/caisseclaire.wav"
                 sndPlaySound(a, 1)
@@ -1172,8 +1169,8 @@ Partial Public Class Form1
 
             '_____Sonds : Son grosse caisse
         ElseIf son = "Grosse caisse" Then
-            ' This sound counts only 1 and 2, like the hi-hat branch, and stalls the same way on a
-            ' leftover beat of 3 or more.
+            ' This sound counts only 1 and 2, like the hi-hat branch, and goes back to 1 the same
+            ' way from a leftover beat of 3 or more.
             Dim x As String
             x = Label_temps.Text
 
@@ -1182,7 +1179,7 @@ Partial Public Class Form1
                 a = "sons/grossecaisse.wav"
                 sndPlaySound(a, 1)
                 Label_temps.Text = 2
-            ElseIf x = "2" Then
+            Else
                 Dim a As String
                 a = "sons/grossecaisse.wav"
                 sndPlaySound(a, 1)

@@ -90,6 +90,11 @@ Public Class MetronomeTests
         form.ComboBox_son.SelectedItem = son
         form.Button_play.PerformClick()
         Assert.Equal({clip & " 2 droite", clip & " 1 gauche", clip & " 2 droite"}, Battre(form, 3))
+        ' Chosen again on beat 3 of the measure in 4, they go on from 1.
+        form.ComboBox_son.SelectedItem = "Classique"
+        Battre(form, 1)
+        form.ComboBox_son.SelectedItem = son
+        Assert.Equal({clip & " 1 gauche", clip & " 2 droite"}, Battre(form, 2))
     End Sub
 
 End Class
