@@ -128,10 +128,10 @@ Partial Public Class Form1
     Public Const SND_STOP = 4
 
     'bibliothèque de fichiers sons
-    Declare Function sndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" (ByVal lpszSoundName As String, ByVal uFlags As Long) As Long
+    Declare Function sndPlaySound Lib "winmm.dll" Alias "sndPlaySoundA" (ByVal lpszSoundName As String, ByVal uFlags As Integer) As Integer
 
     'déclare les fonctions de la bibliothèque winmm pour le contrôle du volume audio
-    Private Declare Function waveOutSetVolume Lib "Winmm" (ByVal wDeviceID As Integer, ByVal dwVolume As Long) As Integer
+    Private Declare Function waveOutSetVolume Lib "Winmm" (ByVal wDeviceID As Integer, ByVal dwVolume As Integer) As Integer
     ''' <summary>
     ''' The Win32 function reports the output volume in the same packed layout that waveOutSetVolume
     ''' takes: the left channel in the low 16 bits and the right channel in the high 16 bits, each
@@ -139,6 +139,6 @@ Partial Public Class Form1
     ''' volume on both sides, and &amp;HFFFF0000 is the right channel at full with the left muted. A
     ''' return value of zero means success, and any other value is an error code.
     ''' </summary>
-    Private Declare Function waveOutGetVolume Lib "Winmm" (ByVal wDeviceID As Integer, ByVal dwVolume As Long) As Integer
+    Private Declare Function waveOutGetVolume Lib "Winmm" (ByVal wDeviceID As Integer, ByRef dwVolume As Integer) As Integer
 
 End Class

@@ -4,10 +4,10 @@
 #include <stdio.h>
 #include <stdint.h>
 
-int64_t sndPlaySoundA(const char *name, int64_t flags)
+int32_t sndPlaySoundA(const char *name, int32_t flags)
 {
     FILE *file = name ? fopen(name, "rb") : NULL;
-    fprintf(stderr, "sndPlaySound: %s, flags %lld, %s\n", name ? name : "(null)", (long long)flags,
+    fprintf(stderr, "sndPlaySound: %s, flags %d, %s\n", name ? name : "(null)", flags,
             file ? "found" : "not found");
     if (file)
         fclose(file);
