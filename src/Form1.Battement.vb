@@ -35,22 +35,20 @@ Partial Public Class Form1
                 ' With no measure, every beat uses the plain click. The counter still toggles
                 ' between 1 and 2 only so that the pendulum keeps alternating.
                 If x = "1" Then
-                    Dim a As String = "sons/classique.wav"
-                    ' Flag 1 is SND_ASYNC: the call returns as soon as playback starts, so the
+                    ' With SND_ASYNC the call returns as soon as playback starts, so the
                     ' tick does not wait for the clip. Starting a new clip stops one still
                     ' playing, so a clip longer than one beat is cut off at the next tick.
                     ' SND_NODEFAULT (2) is not set, so a missing file plays the system default
                     ' sound instead of staying silent. The relative path is resolved against the
                     ' process's current directory, which is not necessarily the executable's
                     ' folder.
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     ' An Integer is assigned to Text and becomes "2" by implicit conversion. The
                     ' next tick compares it with "2" as a string, so the beat must be written as
                     ' bare digits with no padding or formatting.
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 2
@@ -63,14 +61,10 @@ Partial Public Class Form1
                 ' marks beat 2. Every measure below follows the same rule: "_ding" on the first
                 ' beat of each group and the plain click elsewhere.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 3
@@ -85,19 +79,13 @@ Partial Public Class Form1
                 ' measures behave the same way, for example 2, 3, 4, 5, 1 gives right, left,
                 ' right, left, left.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 4
@@ -107,24 +95,16 @@ Partial Public Class Form1
                 x = Label_temps.Text
 
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
 
                 End If
@@ -135,29 +115,19 @@ Partial Public Class Form1
 
                 ' A plain 5 accents only beat 1; the grouped 5s below add a second accent.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 5 (3+2)
@@ -167,29 +137,19 @@ Partial Public Class Form1
 
                 ' Accents fall on the first beat of each group, so 3+2 gives beats 1 and 1+3 = 4.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 5 (2+3)
@@ -199,29 +159,19 @@ Partial Public Class Form1
 
                 ' 2+3 puts the accents on beats 1 and 1+2 = 3.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 6
@@ -231,34 +181,22 @@ Partial Public Class Form1
 
                 ' A 6 accents only beat 1; it is not split into 3+3.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 7
@@ -268,39 +206,25 @@ Partial Public Class Form1
 
                 ' A plain 7 accents only beat 1; the grouped 7s below mark each group start.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 7 (3+4)
@@ -310,39 +234,25 @@ Partial Public Class Form1
 
                 ' 3+4 gives accents on beats 1 and 1+3 = 4.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 7 (4+3)
@@ -352,39 +262,25 @@ Partial Public Class Form1
 
                 ' 4+3 gives accents on beats 1 and 1+4 = 5.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 7 (2+2+3)
@@ -394,39 +290,25 @@ Partial Public Class Form1
 
                 ' 2+2+3 starts its groups at beats 1, 1+2 = 3 and 3+2 = 5.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 7 (2+3+2)
@@ -436,39 +318,25 @@ Partial Public Class Form1
 
                 ' 2+3+2 starts its groups at beats 1, 1+2 = 3 and 3+3 = 6.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 7 (3+2+2)
@@ -478,39 +346,25 @@ Partial Public Class Form1
 
                 ' 3+2+2 starts its groups at beats 1, 1+3 = 4 and 4+2 = 6.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 8
@@ -521,44 +375,28 @@ Partial Public Class Form1
                 ' An 8 accents only beat 1; it is not split into 4+4. 8 is the highest beat the
                 ' label ever holds, which is why the pendulum cases stop at 8.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/classique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     Label_temps.Text = 8
                 ElseIf x = "8" Then
-                    Dim a As String
-                    a = "sons/classique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/classique.wav", SND_ASYNC)
                     ' The last beat always writes 1, so the next tick starts a new bar with the
                     ' accent.
                     Label_temps.Text = 1
@@ -582,14 +420,10 @@ Partial Public Class Form1
                 ' With no measure, the electronic clip is the same on both beats, and the counter
                 ' only drives the pendulum.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 2
@@ -600,14 +434,10 @@ Partial Public Class Form1
 
                 ' Beat 1 is accented, matching the classical measure of 2.
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 3
@@ -617,19 +447,13 @@ Partial Public Class Form1
                 x = Label_temps.Text
 
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 4
@@ -639,24 +463,16 @@ Partial Public Class Form1
                 x = Label_temps.Text
 
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
 
                 End If
@@ -666,29 +482,19 @@ Partial Public Class Form1
                 x = Label_temps.Text
 
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 5 (3+2)
@@ -698,29 +504,19 @@ Partial Public Class Form1
 
                 ' The accents are on beats 1 and 4, as in the classical 5 (3+2).
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 5 (2+3)
@@ -730,29 +526,19 @@ Partial Public Class Form1
 
                 ' The accents are on beats 1 and 3, as in the classical 5 (2+3).
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 6
@@ -761,34 +547,22 @@ Partial Public Class Form1
                 x = Label_temps.Text
 
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 7
@@ -797,39 +571,25 @@ Partial Public Class Form1
                 x = Label_temps.Text
 
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 7 (3+4)
@@ -839,39 +599,25 @@ Partial Public Class Form1
 
                 ' The accents are on beats 1 and 4, as in the classical 7 (3+4).
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 7 (4+3)
@@ -881,39 +627,25 @@ Partial Public Class Form1
 
                 ' The accents are on beats 1 and 5, as in the classical 7 (4+3).
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 7 (2+2+3)
@@ -923,39 +655,25 @@ Partial Public Class Form1
 
                 ' The accents are on beats 1, 3 and 5, as in the classical 7 (2+2+3).
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 7 (2+3+2)
@@ -965,39 +683,25 @@ Partial Public Class Form1
 
                 ' The accents are on beats 1, 3 and 6, as in the classical 7 (2+3+2).
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 7 (3+2+2)
@@ -1007,39 +711,25 @@ Partial Public Class Form1
 
                 ' The accents are on beats 1, 4 and 6, as in the classical 7 (3+2+2).
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
                 '____Mesure en 8
@@ -1048,44 +738,28 @@ Partial Public Class Form1
                 x = Label_temps.Text
 
                 If x = "1" Then
-                    Dim a As String
-                    a = "sons/electronique_ding.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique_ding.wav", SND_ASYNC)
                     Label_temps.Text = 2
                 ElseIf x = "2" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 3
                 ElseIf x = "3" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 4
                 ElseIf x = "4" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 5
                 ElseIf x = "5" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 6
                 ElseIf x = "6" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 7
                 ElseIf x = "7" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 8
                 ElseIf x = "8" Then
-                    Dim a As String
-                    a = "sons/electronique.wav"
-                    sndPlaySound(a, 1)
+                    sndPlaySound("sons/electronique.wav", SND_ASYNC)
                     Label_temps.Text = 1
                 End If
             End If
@@ -1099,14 +773,10 @@ Partial Public Class Form1
             x = Label_temps.Text
 
             If x = "1" Then
-                Dim a As String
-                a = "sons/hithat.wav"
-                sndPlaySound(a, 1)
+                sndPlaySound("sons/hithat.wav", SND_ASYNC)
                 Label_temps.Text = 2
             Else
-                Dim a As String
-                a = "sons/hithat.wav"
-                sndPlaySound(a, 1)
+                sndPlaySound("sons/hithat.wav", SND_ASYNC)
                 Label_temps.Text = 1
             End If
 
@@ -1118,14 +788,10 @@ Partial Public Class Form1
             x = Label_temps.Text
 
             If x = "1" Then
-                Dim a As String
-                a = "sons/rimshot.wav"
-                sndPlaySound(a, 1)
+                sndPlaySound("sons/rimshot.wav", SND_ASYNC)
                 Label_temps.Text = 2
             Else
-                Dim a As String
-                a = "sons/rimshot.wav"
-                sndPlaySound(a, 1)
+                sndPlaySound("sons/rimshot.wav", SND_ASYNC)
                 Label_temps.Text = 1
             End If
 
@@ -1137,14 +803,10 @@ Partial Public Class Form1
             x = Label_temps.Text
 
             If x = "1" Then
-                Dim a As String
-                a = "sons/ride.wav"
-                sndPlaySound(a, 1)
+                sndPlaySound("sons/ride.wav", SND_ASYNC)
                 Label_temps.Text = 2
             Else
-                Dim a As String
-                a = "sons/ride.wav"
-                sndPlaySound(a, 1)
+                sndPlaySound("sons/ride.wav", SND_ASYNC)
                 Label_temps.Text = 1
             End If
 
@@ -1156,14 +818,10 @@ Partial Public Class Form1
             x = Label_temps.Text
 
             If x = "1" Then
-                Dim a As String
-                a = "sons/caisseclaire.wav"
-                sndPlaySound(a, 1)
+                sndPlaySound("sons/caisseclaire.wav", SND_ASYNC)
                 Label_temps.Text = 2
             Else
-                Dim a As String
-                a = "sons/caisseclaire.wav"
-                sndPlaySound(a, 1)
+                sndPlaySound("sons/caisseclaire.wav", SND_ASYNC)
                 Label_temps.Text = 1
             End If
 
@@ -1175,14 +833,10 @@ Partial Public Class Form1
             x = Label_temps.Text
 
             If x = "1" Then
-                Dim a As String
-                a = "sons/grossecaisse.wav"
-                sndPlaySound(a, 1)
+                sndPlaySound("sons/grossecaisse.wav", SND_ASYNC)
                 Label_temps.Text = 2
             Else
-                Dim a As String
-                a = "sons/grossecaisse.wav"
-                sndPlaySound(a, 1)
+                sndPlaySound("sons/grossecaisse.wav", SND_ASYNC)
                 Label_temps.Text = 1
             End If
         End If
