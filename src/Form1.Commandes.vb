@@ -64,7 +64,7 @@ Partial Public Class Form1
     ''' The index order must follow the item order of ListBox_tempo: index 0 is 40 and index 10 is
     ''' 200. With no selection (index -1), the tempo is kept and only the interval is recomputed.
     ''' </summary>
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox_tempo.SelectedIndexChanged
+    Private Sub ListBox_tempo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox_tempo.SelectedIndexChanged
         If ListBox_tempo.SelectedIndex = 0 Then Label_tempo.Text = 40
         If ListBox_tempo.SelectedIndex = 1 Then Label_tempo.Text = 50
         If ListBox_tempo.SelectedIndex = 2 Then Label_tempo.Text = 60
