@@ -281,7 +281,7 @@ Partial Public Class Form1
         ' Chr(10) is a line feed, which MessageBox shows as a line break. The breaks are placed by
         ' hand, so rewording the text means moving them. The 30 seconds stated here must agree
         ' with the value set in Button_stop_jeu_Click.
-        MessageBox.Show(((((("Le but de ce jeu est de trouver le tempo entendu en moins de 30 secondes." & Chr(10)) + "Pour répondre, cliquez sur un des boutons contenant un numéro. Si la réponse ") + Chr(10)) + "est fausse, le bouton devient inaccessible. Le programme vous indique alors si ") + Chr(10)) + "le tempo est plus rapide ou plus lent. Dans le niveau 5, il n’y a plus ces indications.", "Aide", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show("Le but de ce jeu est de trouver le tempo entendu en moins de 30 secondes." & Chr(10) & "Pour répondre, cliquez sur un des boutons contenant un numéro. Si la réponse " & Chr(10) & "est fausse, le bouton devient inaccessible. Le programme vous indique alors si " & Chr(10) & "le tempo est plus rapide ou plus lent. Dans le niveau 5, il n’y a plus ces indications.", "Aide", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     ''' <summary>
@@ -521,9 +521,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AProposToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AProposToolStripMenuItem.Click
-        ' Text lines are joined with Chr(10) line feeds. The & and + operators both concatenate
-        ' here, because every operand is a String.
-        MessageBox.Show(((("Métronome virtuel Quabenia - Version 1.00" & Chr(10)) + "Copyright © metronome-virtuel.example - 2009" & Chr(10)) + "Conception : Jean Dupont" & Chr(10)) + "Tous droits réservés", "Métronome virtuel Quabenia", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        ' Text lines are joined with Chr(10) line feeds.
+        MessageBox.Show("Métronome virtuel Quabenia - Version 1.00" & Chr(10) & "Copyright © metronome-virtuel.example - 2009" & Chr(10) & "Conception : Jean Dupont" & Chr(10) & "Tous droits réservés", "Métronome virtuel Quabenia", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
 End Class
